@@ -28,3 +28,6 @@ Public Class OrdersID
     ''' </summary>
     Public Property Data As List(Of OrderRetrive)
 End Class
+Public Class OrderRetrive
+
+End Class

@@ -13,6 +13,10 @@ Public Class Form10
     ''' Read once when the class is first used, so later changes to this setting are not seen.
     ''' </summary>
     Private Shared Latest_Token As String = My.Settings.Latest_Token
+    Private Shared UCC As String = My.Settings.UCC
+    Private Shared Password As String = My.Settings.Password
+    Private Shared B64 As String = My.Settings.B64
+    Private Shared YOB As String = My.Settings.YOB
 
     Sub New()
 

@@ -136,6 +136,9 @@ Public Class Form8
         End Using
         Return obj
     End Function
+    Public Shared Function ReadFromJsonString(Of T As New)(jsonString As String) As T
+        Return JsonConvert.DeserializeObject(Of T)(jsonString)
+    End Function
     Private Sub Handler02(sender As Object, e As EventArgs)
 
     End Sub

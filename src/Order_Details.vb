@@ -54,3 +54,9 @@ End Class
 Public Class NewOrders2
     Public Property Getportfolio As List(Of portfolio2)
 End Class
+Public Class portfolio
+
+End Class
+Public Class portfolio2
+
+End Class

@@ -11,6 +11,7 @@ Partial Public Class PlaceOrder
     ''' EnumWindows calls the delegate once for each top-level window, passing p1 through as lParam
     ''' each time.
     ''' </summary>
+    Private Delegate Function EnumWindowsProc(ByVal hwnd As Integer, ByVal lParam As Integer) As Integer
     Private Declare Function EnumWindows Lib "user32" (ByVal p0 As EnumWindowsProc, ByVal p1 As Integer) As Integer
     ''' <summary>
     ''' Declare without Auto marshals strings as ANSI, so FindWindow, FindWindowEx and SendMessage
