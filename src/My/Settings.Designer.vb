@@ -44,64 +44,49 @@ Namespace My
             End Get
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property Latest_Token() As String
+        Public ReadOnly Property Latest_Token() As String
             Get
                 Return CType(Me("Latest_Token"),String)
             End Get
-            Set
-                Me("Latest_Token") = value
-            End Set
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property UCC() As String
+        Public ReadOnly Property UCC() As String
             Get
                 Return CType(Me("UCC"),String)
             End Get
-            Set
-                Me("UCC") = value
-            End Set
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property Password() As String
+        Public ReadOnly Property Password() As String
             Get
                 Return CType(Me("Password"),String)
             End Get
-            Set
-                Me("Password") = value
-            End Set
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property B64() As String
+        Public ReadOnly Property B64() As String
             Get
                 Return CType(Me("B64"),String)
             End Get
-            Set
-                Me("B64") = value
-            End Set
         End Property
         
-        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.DefaultSettingValueAttribute("")>  _
-        Public Property YOB() As String
+        Public ReadOnly Property YOB() As String
             Get
                 Return CType(Me("YOB"),String)
             End Get
-            Set
-                Me("YOB") = value
-            End Set
         End Property
     End Class
 End Namespace
