@@ -34,6 +34,9 @@ Public Class Form10
     Private Shared ticker As Ticker
 
     Private Sub Form10_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        login_to_aliceblue()
+        subscribetomonths()
+        RunTheCode(Latest_Token)
     End Sub
     Private tokenid As String
     Private token As String
