@@ -308,8 +308,8 @@ Public Class Form8
         Return Nothing
     End Function
     Public Shared Function LastMonday(year As Integer, month As Integer) As Date
-
-        Return Nothing
+        Dim lastDay As New Date(year, month, Date.DaysInMonth(year, month))
+        Return lastDay.AddDays(-((lastDay.DayOfWeek - DayOfWeek.Monday + 7) Mod 7))
     End Function
     Private Sub Handler49(sender As Object, e As EventArgs)
 
