@@ -25,6 +25,7 @@ Public Class Form10Tests
             Dim reading As Task(Of String) = Task.Run(Function() program.StandardOutput.ReadLine() & vbLf & program.StandardOutput.ReadLine())
             Dim finished As Boolean = reading.Wait(TimeSpan.FromSeconds(60))
             program.Kill()
+            program.WaitForExit()
             Assert.True(finished, "the program printed no chart history within a minute")
             Dim printed As String = reading.Result
             Assert.StartsWith("I am here in login sub" & vbLf & "{""stat"":""Ok""", printed)
@@ -32,5 +33,6 @@ Public Class Form10Tests
             Assert.Contains("2025-12-01 09:15:00", printed)
             Assert.DoesNotContain("2025-11-27", printed)
         End Using
+        Directory.Delete(folder, True)
     End Sub
 End Class
