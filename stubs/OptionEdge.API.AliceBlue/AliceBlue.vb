@@ -20,7 +20,7 @@ Namespace OptionEdge.API.AliceBlue
     Public Class AliceBlue
         Implements IAliceBlue
 
-        Private ReadOnly dataFolder As String = Environment.GetEnvironmentVariable("ALICEBLUE_DATA")
+        Private ReadOnly dataFolder As String = If(Environment.GetEnvironmentVariable("ALICEBLUE_DATA"), "")
         Private ReadOnly contracts As New Dictionary(Of String, List(Of Contract))
         Private sessionID As String
 
@@ -37,7 +37,7 @@ Namespace OptionEdge.API.AliceBlue
 
         Public Function GetContractMaster(exchange As String) As String Implements IAliceBlue.GetContractMaster
             If sessionID Is Nothing Then Return "Not_Ok: no session"
-            Dim file As String = Path.Combine(If(dataFolder, ""), exchange & ".json")
+            Dim file As String = Path.Combine(dataFolder, exchange & ".json")
             If Not IO.File.Exists(file) Then Return "Not_Ok: no contract master for " & exchange
             Dim master = JsonConvert.DeserializeObject(Of Dictionary(Of String, List(Of Contract)))(IO.File.ReadAllText(file))
             contracts(exchange) = If(master.ContainsKey(exchange), master(exchange), New List(Of Contract))
@@ -57,8 +57,8 @@ Namespace OptionEdge.API.AliceBlue
         Public Function ChartHistory(token As String, resolution As String, fromDate As String) As String Implements IAliceBlue.ChartHistory
             If sessionID Is Nothing Then Return NotOk("no session")
             If resolution <> "1" Then Return NotOk("only resolution 1 is served")
-            Dim file As String = Path.Combine(If(dataFolder, ""), "history", token & ".json")
-            If String.IsNullOrEmpty(token) OrElse Not IO.File.Exists(file) Then Return NotOk("no history for token " & token)
+            Dim file As String = Path.Combine(dataFolder, "history", token & ".json")
+            If Not IO.File.Exists(file) Then Return NotOk("no history for token " & token)
             Dim from As Date = Date.ParseExact(fromDate, "yyyy-MM-dd", CultureInfo.InvariantCulture)
             Dim candles = JArray.Parse(IO.File.ReadAllText(file)).Where(Function(c) CDate(c("time")).Date >= from)
             Return New JObject(New JProperty("stat", "Ok"), New JProperty("result", New JArray(candles))).ToString(Formatting.None)

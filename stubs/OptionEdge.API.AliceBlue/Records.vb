@@ -3,16 +3,10 @@
 Imports Newtonsoft.Json
 
 Namespace OptionEdge.API.AliceBlue.Records
-    ''' <summary>One row of a contract master file, bound by the file's own keys.</summary>
+    ''' <summary>One row of a contract master file: the keys that GetScripInfo matches on.</summary>
     Public Class Contract
-        <JsonProperty("exch")>
-        Public Property Exchange As String
-        <JsonProperty("exchange_segment")>
-        Public Property ExchangeSegment As String
         <JsonProperty("formatted_ins_name")>
         Public Property FormattedInstrumentName As String
-        <JsonProperty("token")>
-        Public Property Token As String
         <JsonProperty("trading_symbol")>
         Public Property TradingSymbol As String
     End Class
