@@ -2,7 +2,7 @@ Imports Newtonsoft.Json
 Imports Newtonsoft.Json.Linq
 Public Class Orders
 
-    Public Property pending_orders As List(Of Orders)
+    Public Property pending_orders As List(Of cOrders)
     Public Property completed_orders As List(Of cOrders)
 
 End Class

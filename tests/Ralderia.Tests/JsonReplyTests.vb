@@ -25,6 +25,10 @@ Public Class JsonReplyTests
         Dim book = Form8.ReadFromJsonFile(Of netposition)(WriteJson("{""positions"":[{""m2m"":""-42.75"",""net_quantity"":""50""}]}"))
         Assert.Equal("-42.75", book.positions(0).MarkToMarket)
         Assert.Equal("50", book.positions(0).net_quantity)
+
+        Dim orders = Form8.ReadFromJsonFile(Of Orders)(WriteJson("{""pending_orders"":[{""trading_symbol"":""SBIN-EQ"",""remaining_quantity"":10}]}"))
+        Assert.Equal("SBIN-EQ", orders.pending_orders(0).trading_symbol)
+        Assert.Equal(10, orders.pending_orders(0).remaining_quantity)
     End Sub
 
     <Fact>
