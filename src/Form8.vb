@@ -104,7 +104,7 @@ Public Class Form8
     End Function
     Private Shared Function ConvertInt64(value As Long) As Long
 
-        Return CLng(0)
+        Return 0
     End Function
     ''' <summary>
     ''' Newtonsoft.Json leaves fields missing from the JSON at their defaults (0 or Nothing). data
@@ -127,11 +127,11 @@ Public Class Form8
     Public Shared Function ReadFromJsonFile(Of T As New)(filePath As String) As T
         Dim obj As T
         Using reader As StreamReader = New StreamReader(filePath)
-            Dim xmlString As String = reader.ReadToEnd()
+            Dim jsonString As String = reader.ReadToEnd()
             ' Closing before parsing means the file is not held open while ReadFromJsonString
             ' runs. The Using block still disposes the reader if reading throws.
             reader.Close()
-            obj = ReadFromJsonString(Of T)(xmlString)
+            obj = ReadFromJsonString(Of T)(jsonString)
 
         End Using
         Return obj
@@ -175,7 +175,7 @@ Public Class Form8
     ''' <summary>
     ''' With no As clause, the return type is Object.
     ''' </summary>
-    Function Ordermanager(Excanhage As String, Token As String, Quantity As String, tradetype As String, type As String, CoverPrice As String, BookPrice As String, TSL As String)
+    Function Ordermanager(Exchange As String, Token As String, Quantity As String, tradetype As String, type As String, CoverPrice As String, BookPrice As String, TSL As String)
 
         Return Nothing
     End Function
